@@ -1,0 +1,57 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblProgramName As System.Windows.Forms.Label
+    Friend WithEvents btnClearResults As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents txtbxReportDirectory As System.Windows.Forms.TextBox
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents grpbxHelp As System.Windows.Forms.GroupBox
+    Friend WithEvents txbxHelp As System.Windows.Forms.TextBox
+    Friend WithEvents btnSaveResults As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnDemo As System.Windows.Forms.Button
+    Friend WithEvents bgWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents z As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents tlpContainer As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents btnDC1000ErrorCode_Help As System.Windows.Forms.Button
+    Friend WithEvents DataGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TpTestSetup As System.Windows.Forms.TabPage
+    Friend WithEvents gpDC100 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblMaxCurrent As System.Windows.Forms.Label
+    Friend WithEvents lblSteps As System.Windows.Forms.Label
+    Friend WithEvents nudSteps As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblMinCurrent As System.Windows.Forms.Label
+    Friend WithEvents nudMinCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnMinCurrent_Help As System.Windows.Forms.Button
+    Friend WithEvents btnSteps_Help As System.Windows.Forms.Button
+    Friend WithEvents btnMaxCurrent_Help As System.Windows.Forms.Button
+    Friend WithEvents btnTestSetUp_Help As System.Windows.Forms.Button
+    Friend WithEvents btnIntegration_Help As System.Windows.Forms.Button
+    Friend WithEvents lblIntergration As System.Windows.Forms.Label
+    Friend WithEvents cmbIntegration As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAbort_Help As System.Windows.Forms.Button
+    Friend WithEvents btnStart_Help As System.Windows.Forms.Button
+    Friend WithEvents btnLoNode_Help As System.Windows.Forms.Button
+    Friend WithEvents btnVolts_Help As System.Windows.Forms.Button
+    Friend WithEvents btnUOM_Help As System.Windows.Forms.Button
+    Friend WithEvents lblNumDC1000 As System.Windows.Forms.Label
+    Friend WithEvents btnHiNode_Help As System.Windows.Forms.Button
+    Friend WithEvents lblDC1000 As System.Windows.Forms.Label
+    Friend WithEvents btnFreq_Help As System.Windows.Forms.Button
+    Friend WithEvents btnLCRselect_Help As System.Windows.Forms.Button
+    Friend WithEvents btnStart As System.Windows.Forms.Button
+    Friend WithEvents cmbLCRmeter As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAbort As System.Windows.Forms.Button
+    Friend WithEvents lblLoNode As System.Windows.Forms.Label
+    Friend WithEvents nudLoNode As System.Windows.Forms.NumericUpDown
+End Class
