@@ -120,7 +120,7 @@ Module DCComm
             comm.RtsEnable = True
         End If
 
-        comm.ReceivedBytesThreshold = 1
+        ' ReceivedBytesThreshold keeps its default of 1: Mono does not implement setting it.
         comm.BaudRate = sBaud
         comm.DataBits = 8
         comm.Parity = Parity.None
@@ -224,6 +224,23 @@ Open_Tab:
             Threading.Thread.Sleep(10)
         End If
 
+    End Function
+
+    ''' <summary>
+    ''' Reads the reply line to the oldest command that TxRs232 queued into Rx_buffer, setting fLfRxd
+    ''' when its LF arrives within RXTimeout. True when it is the queued reply ("" takes any reply).
+    ''' </summary>
+    Public Function RxRs232() As Boolean
+        Dim sExpected As String = Tx_Response(1)
+        Tx_Response.Remove(1)
+        Rx_buffer = ""
+        Try
+            Rx_buffer = comm.ReadLine()
+            fLfRxd = True
+        Catch ex As Exception
+            Return False
+        End Try
+        Return sExpected = "" Or Rx_buffer = sExpected
     End Function
 
     ''' <summary>

@@ -100,6 +100,14 @@ Partial Public Class Main
     Dim intHelp As Integer  '   Integer value for the selected help button.
     Dim ProgramLoad As Boolean  '   Program is loaded or not.
 
+    ''' <summary>
+    ''' The GPIB primary address that GPIBCom talks to: the one picked in nudGPIBAddr.
+    ''' </summary>
+    Public Shared GPIBaddr As String
+    ''' <summary>
+    ''' GPIBCom's last reply, with its line feeds removed, or "RX Timeout".
+    ''' </summary>
+    Public Shared IncomingMsg As String
     Public _strFreq As String  ' Frequency for the report.
     Public _strVolt As String  ' Voltage for the report.
     ''' <summary>
