@@ -1243,7 +1243,7 @@ Partial Class Main
         'nudGPIBAddr
         '
         resources.ApplyResources(Me.nudGPIBAddr, "nudGPIBAddr")
-        Me.nudGPIBAddr.Maximum = New Decimal(New Integer() {32, 0, 0, 0})
+        Me.nudGPIBAddr.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
         Me.nudGPIBAddr.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudGPIBAddr.Name = "nudGPIBAddr"
         Me.nudGPIBAddr.Value = New Decimal(New Integer() {17, 0, 0, 0})

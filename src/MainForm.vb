@@ -35,6 +35,48 @@ Partial Public Class Main
         End If
     End Sub
 
+    Private Sub nudGPIBAddr_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudGPIBAddr.ValueChanged, MyBase.Load
+        GPIBaddr = nudGPIBAddr.Value
+    End Sub
+
+    Private Sub btnTestLCRComm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTestLCRComm.Click
+        If optUSB.Checked AndAlso DC_Connection_Open_USB() = 0 Then
+            lblStatus.Text = "No LCR meter was found on USB or serial."
+            Return
+        End If
+        Try
+            lblStatus.Text = "LCR meter: " & AskLCR("*IDN?")
+        Catch ex As Exception
+            lblStatus.Text = "The LCR meter did not answer: " & ex.Message
+        End Try
+        CloseLCR()
+    End Sub
+
+    ''' <summary>
+    ''' Sends sCmd to the LCR meter over the link picked on the Comms tab: GPIB at GPIBaddr, or the USB
+    ''' or serial link that DC_Connection_Open_USB opened. With bReply, returns the meter's reply line.
+    ''' </summary>
+    Private Function AskLCR(ByVal sCmd As String, Optional ByVal bReply As Boolean = True) As String
+        AskLCR = ""
+        If optGPIB.Checked Then
+            GPIBCom(sCmd, bReply)
+            If bReply AndAlso IncomingMsg = "RX Timeout" Then Throw New TimeoutException(IncomingMsg)
+            If bReply Then AskLCR = IncomingMsg
+        ElseIf UseSerialSession Then
+            COMPort.WriteLine(sCmd)
+            If bReply Then AskLCR = COMPort.ReadLine()
+        Else
+            usb_session.Write(sCmd & vbLf)
+            If bReply Then AskLCR = usb_session.ReadString().TrimEnd(vbLf)
+        End If
+    End Function
+
+    ''' <summary>Closes the USB or serial link to the LCR meter; GPIBCom closes its own.</summary>
+    Private Sub CloseLCR()
+        If optGPIB.Checked Then Return
+        If UseSerialSession Then COMPort.Close() Else usb_session.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Sends sCmd to the DC1000 on the open port and returns its reply line. Throws when it does not
     ''' answer within RXTimeout, or answers other than sReply ("" takes any reply).
