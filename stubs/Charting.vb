@@ -1,6 +1,7 @@
 ' Stand-in for the Chart of System.Windows.Forms.DataVisualization, which Mono cannot create
 ' (its BeginInit throws). Built in place of the framework's assembly when not on Windows: a Chart
-' control holding ChartAreas and Series that draws each series' points as a line with markers.
+' control holding ChartAreas and Series that draws each series' points as a line with markers,
+' redrawn as points come and go.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -52,9 +53,24 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property ChartAreas As New List(Of ChartArea)
         Public ReadOnly Property Series As New List(Of Series)
 
+        Private WithEvents Repainter As New Timer With {.Interval = 250, .Enabled = True}
+        Private PointsDrawn As Integer
+
         Public Sub New()
             DoubleBuffered = True
             BackColor = Color.White
+        End Sub
+
+        ''' <summary>Redraws when the number of points has changed, as the real chart redraws on each change.</summary>
+        Private Sub Repainter_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Repainter.Tick
+            Dim count As Integer = Series.Sum(Function(s) s.Points.Count)
+            If count <> PointsDrawn Then Invalidate()
+            PointsDrawn = count
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then Repainter.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -44,6 +44,16 @@ Module Runner
         Return f
     End Function
 
+    ''' <summary>Lets the program run until done() holds, failing after the given seconds.</summary>
+    Public Sub WaitUntil(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim deadline As Date = Now.AddSeconds(seconds)
+        Do Until done() OrElse Now > deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Check(done(), "done within " & seconds & " s")
+    End Sub
+
     ''' <summary>Brings the button's tab to the front, as the user would, and clicks it.</summary>
     Public Sub Press(ByVal btn As Button)
         Dim c As Control = btn
