@@ -18,6 +18,19 @@ Partial Public Class Main
         Next
     End Sub
 
+    ''' <summary>Shows the topic of the help button pressed in the help box; its Tag numbers the topic.</summary>
+    Private Sub Help_Click(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles btnTestSetUp_Help.Click, btnLCRselect_Help.Click, btnFreq_Help.Click, btnVolts_Help.Click,
+                btnUOM_Help.Click, btnIntegration_Help.Click, btnHiNode_Help.Click, btnLoNode_Help.Click,
+                btnMinCurrent_Help.Click, btnMaxCurrent_Help.Click, btnSteps_Help.Click, btnStart_Help.Click,
+                btnAbort_Help.Click, btnDemo_Help.Click, btnOCcomp_Help.Click, btnSCcomp_Help.Click,
+                BtnOCComp_Help_Click_ManualMode.Click, BtnSCComp_Help_Click_ManualMode.Click,
+                btnDC_RS232_Help.Click, btnTestCommHelp.Click, btnLCR_IEEE_Help.Click,
+                btnTestLCRCommHelp.Click, btnDC1000ErrorCode_Help.Click
+        intHelp = sender.Tag
+        txbxHelp.Text = My.Resources.ResourceManager.GetString(sender.Name)
+    End Sub
+
     Private Sub btnTestComm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTestComm.Click
         If cmboboxPortSelect.Text = "" Then
             lblStatus.Text = "No serial port was found for the DC1000."
