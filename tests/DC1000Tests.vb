@@ -16,7 +16,7 @@ Module DC1000Tests
     End Sub
 
     Public Sub ASilentDC1000GivesAStatusMessage()
-        Using silent As Process = Process.Start("socat", "pty,raw,echo=0,link=/tmp/silent-dc1000 pty,raw,echo=0")
+        Using silent As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=/tmp/silent-dc1000 pty,raw,echo=0") With {.UseShellExecute = False})
             Threading.Thread.Sleep(500)
             Dim f As Main = ShownMain()
             f.cmboboxPortSelect.SelectedIndex = f.cmboboxPortSelect.Items.Add("/tmp/silent-dc1000")

@@ -28,6 +28,7 @@ Module Bench
     ''' <summary>Answers each line that comes in on the port with reply(line); Nothing sends no reply.</summary>
     Private Sub Serve(ByVal port As Integer, ByVal reply As Func(Of String, String))
         Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
         listener.Start()
         Dim accept As New Thread(Sub()
                                      Do
