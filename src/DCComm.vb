@@ -245,7 +245,7 @@ Open_Tab:
 
     ''' <summary>
     ''' Returns the COM number digits for a serial match, a VISA address for a listed USB ID, or ""
-    ''' when nothing matches. When several match, the last one found wins.
+    ''' when nothing matches. When several match, the last one found wins, and UseSerialSession tells which.
     ''' </summary>
     Public Function load_resources() As String
         ' function returns addresses instruments if found when multiple instruments
@@ -269,21 +269,20 @@ Open_Tab:
         'do filtering for only devices found on COM ports with HIOKI in the name.
         For Each Name As String In names            'first check if the PowerSupply is in the list of found COM ports
             If Name.Contains("HIOKI") Then
-                ' All digits in the caption are kept, so "Device (COM7)" gives "7".
-                SerialPortString = Regex.Replace(Name, "[^0-9]", "")
+                ' Only the digits of "(COMn)" are kept, so "Device 3536 (COM7)" gives "7".
+                SerialPortString = Regex.Match(Name, "\(COM(\d+)\)").Groups(1).Value
                 UseSerialSession = True
                 Exit For
             End If
         Next
 
+        Try
 
         Dim rm As VisaNS.ResourceManager = VisaNS.ResourceManager.GetLocalManager()
         ' "?*" matches every VISA resource.
         Dim FoundResources() As String = rm.FindResources("?*")
 
         load_resources = ""
-
-        Try
 
             For Each address As String In FoundResources
 
@@ -307,11 +306,13 @@ Open_Tab:
                     If address.Contains("ASRL") Then
                         If DevicePresent Then
                             load_resources = SerialPortString
+                            UseSerialSession = True
                         End If
                     End If
                     ' Only these vendor::product ID pairs are accepted as the instrument.
                     If address.Contains("USB") AndAlso ((address.Contains("0x0957::0x0909")) Or (address.Contains("0x2A8D::0x2F01")) Or (address.Contains("0x0471::0x2827")) Or (address.Contains("0x108F::0x0001"))) Then
                         load_resources = address
+                        UseSerialSession = False
                     End If
                 End If
             Next

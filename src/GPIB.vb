@@ -16,8 +16,8 @@ Module GPIB
     End Sub
 
     ''' <summary>
-    ''' Makes up to three open-write-read-close attempts and retries only while IncomingMsg equals
-    ''' "RX Timeout". When RCVdata is False, IncomingMsg keeps its previous value.
+    ''' Makes up to three open-write-read-close attempts and retries only while the read gives
+    ''' "RX Timeout". When RCVdata is False, the command is sent once and IncomingMsg keeps its previous value.
     ''' </summary>
     Public Sub GPIBCom(ByVal Txdata As String, ByVal RCVdata As Boolean)
 
@@ -30,7 +30,7 @@ Module GPIB
                 Main.IncomingMsg = Replace(ReadGPIB(), vbLf, "")
             End If
             CloseGPIB()
-            If (Main.IncomingMsg <> "RX Timeout") Then
+            If (Not RCVdata) Or (Main.IncomingMsg <> "RX Timeout") Then
                 Exit For
             End If
         Next

@@ -14,6 +14,7 @@ Module LCRTests
     Public Sub TestLCRCommFindsTheMeterOnUsbAndSerialOrSaysNone()
         For Each c As String() In {({UsbMeter, "", "LCR meter: " & Identity}),
                                    ({"ASRL1::INSTR;ASRL5::INSTR", "Communications Port (COM1);HIOKI LCR meter (COM5)", "LCR meter: " & Identity}),
+                                   ({"ASRL5::INSTR", "HIOKI IM3536 LCR meter (COM5)", "LCR meter: " & Identity}),
                                    ({"GPIB0::INTFC", "", "No LCR meter was found on USB or serial."})}
             Environment.SetEnvironmentVariable("VISA_RESOURCES", c(0))
             Environment.SetEnvironmentVariable("PNP_CAPTIONS", c(1))
@@ -44,6 +45,8 @@ Module LCRTests
         Environment.SetEnvironmentVariable("PNP_CAPTIONS", "Communications Port (COM1);HIOKI LCR meter (COM7)")
         Environment.SetEnvironmentVariable("VISA_RESOURCES", "ASRL1::INSTR;ASRL7::INSTR")
         Check(load_resources() = "7" AndAlso UseSerialSession, "the COM digits of the meter's serial port")
+        Environment.SetEnvironmentVariable("VISA_RESOURCES", "ASRL7::INSTR;" & UsbMeter)
+        Check(load_resources() = UsbMeter AndAlso Not UseSerialSession, "a USB meter found after the serial one is opened as USB")
         Environment.SetEnvironmentVariable("PNP_CAPTIONS", "Communications Port (COM1)")
         Environment.SetEnvironmentVariable("VISA_RESOURCES", "ASRL1::INSTR;GPIB0::17::INSTR;USB0::0x1234::0x0001::X::INSTR")
         Check(load_resources() = "" AndAlso Not UseSerialSession, "nothing when no meter matches")
