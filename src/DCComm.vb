@@ -264,7 +264,7 @@ Open_Tab:
         Dim names As List(Of String) = New List(Of String)
         Dim filteredNames As List(Of String) = New List(Of String)
 
-        names = ListOfCOMPOrts()
+        names = ListOfCOMPorts()
 
         'do filtering for only devices found on COM ports with HIOKI in the name.
         For Each Name As String In names            'first check if the PowerSupply is in the list of found COM ports
@@ -330,7 +330,7 @@ Open_Tab:
     ''' <summary>
     ''' On a WMI error a message is shown and an empty list is returned, so no serial match is made.
     ''' </summary>
-    Private Function ListOfCOMPOrts() As List(Of String)
+    Private Function ListOfCOMPorts() As List(Of String)
         'returns a list of strings with COM names and COMM numbers.  Checks for USB serial devices
 
         Dim COMPortStrings As New List(Of String)

@@ -30,7 +30,7 @@ Partial Class Main
         Me.btnDemo = New System.Windows.Forms.Button()
         Me.bgWorker = New System.ComponentModel.BackgroundWorker()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.z = New System.Windows.Forms.Label()
+        Me.lblStatusCaption = New System.Windows.Forms.Label()
         Me.lblStatus = New System.Windows.Forms.Label()
         Me.tlpContainer = New System.Windows.Forms.TableLayoutPanel()
         Me.tlpLanguage = New System.Windows.Forms.TableLayoutPanel()
@@ -46,7 +46,7 @@ Partial Class Main
         Me.lblTestVoltage = New System.Windows.Forms.Label()
         Me.btnIntegration_Help = New System.Windows.Forms.Button()
         Me.cmbUnits = New System.Windows.Forms.ComboBox()
-        Me.lblIntergration = New System.Windows.Forms.Label()
+        Me.lblIntegration = New System.Windows.Forms.Label()
         Me.lblUnits = New System.Windows.Forms.Label()
         Me.cmbIntegration = New System.Windows.Forms.ComboBox()
         Me.lblFrequency = New System.Windows.Forms.Label()
@@ -114,7 +114,7 @@ Partial Class Main
         Me.RbSCXMilli = New System.Windows.Forms.RadioButton()
         Me.RbSCXMicro = New System.Windows.Forms.RadioButton()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.RbSCRMirco = New System.Windows.Forms.RadioButton()
+        Me.RbSCRMicro = New System.Windows.Forms.RadioButton()
         Me.RbSCRMilli = New System.Windows.Forms.RadioButton()
         Me.TxtSCCompRManualMode = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -286,16 +286,16 @@ Partial Class Main
         '
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.tlpContainer.SetColumnSpan(Me.Panel2, 5)
-        Me.Panel2.Controls.Add(Me.z)
+        Me.Panel2.Controls.Add(Me.lblStatusCaption)
         Me.Panel2.Controls.Add(Me.lblStatus)
         resources.ApplyResources(Me.Panel2, "Panel2")
         Me.Panel2.Name = "Panel2"
         '
-        'z
+        'lblStatusCaption
         '
-        resources.ApplyResources(Me.z, "z")
-        Me.z.ForeColor = System.Drawing.Color.Blue
-        Me.z.Name = "z"
+        resources.ApplyResources(Me.lblStatusCaption, "lblStatusCaption")
+        Me.lblStatusCaption.ForeColor = System.Drawing.Color.Blue
+        Me.lblStatusCaption.Name = "lblStatusCaption"
         '
         'lblStatus
         '
@@ -395,7 +395,7 @@ Partial Class Main
         Me.GroupBox1.Controls.Add(Me.lblTestVoltage)
         Me.GroupBox1.Controls.Add(Me.btnIntegration_Help)
         Me.GroupBox1.Controls.Add(Me.cmbUnits)
-        Me.GroupBox1.Controls.Add(Me.lblIntergration)
+        Me.GroupBox1.Controls.Add(Me.lblIntegration)
         Me.GroupBox1.Controls.Add(Me.lblUnits)
         Me.GroupBox1.Controls.Add(Me.cmbIntegration)
         Me.GroupBox1.Controls.Add(Me.lblFrequency)
@@ -451,10 +451,10 @@ Partial Class Main
         Me.cmbUnits.Items.AddRange(New Object() {resources.GetString("cmbUnits.Items"), resources.GetString("cmbUnits.Items1"), resources.GetString("cmbUnits.Items2"), resources.GetString("cmbUnits.Items3"), resources.GetString("cmbUnits.Items4")})
         Me.cmbUnits.Name = "cmbUnits"
         '
-        'lblIntergration
+        'lblIntegration
         '
-        resources.ApplyResources(Me.lblIntergration, "lblIntergration")
-        Me.lblIntergration.Name = "lblIntergration"
+        resources.ApplyResources(Me.lblIntegration, "lblIntegration")
+        Me.lblIntegration.Name = "lblIntegration"
         '
         'lblUnits
         '
@@ -983,16 +983,16 @@ Partial Class Main
         '
         'Panel1
         '
-        Me.Panel1.Controls.Add(Me.RbSCRMirco)
+        Me.Panel1.Controls.Add(Me.RbSCRMicro)
         Me.Panel1.Controls.Add(Me.RbSCRMilli)
         resources.ApplyResources(Me.Panel1, "Panel1")
         Me.Panel1.Name = "Panel1"
         '
-        'RbSCRMirco
+        'RbSCRMicro
         '
-        resources.ApplyResources(Me.RbSCRMirco, "RbSCRMirco")
-        Me.RbSCRMirco.Name = "RbSCRMirco"
-        Me.RbSCRMirco.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.RbSCRMicro, "RbSCRMicro")
+        Me.RbSCRMicro.Name = "RbSCRMicro"
+        Me.RbSCRMicro.UseVisualStyleBackColor = True
         '
         'RbSCRMilli
         '

@@ -7,7 +7,7 @@ Partial Class Main
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents RbSCXMilli As System.Windows.Forms.RadioButton
     Friend WithEvents TxtSCCompXManualMode As System.Windows.Forms.TextBox
-    Friend WithEvents RbSCRMirco As System.Windows.Forms.RadioButton
+    Friend WithEvents RbSCRMicro As System.Windows.Forms.RadioButton
     Friend WithEvents RbSCRMilli As System.Windows.Forms.RadioButton
     Friend WithEvents BtnSCCompManualMode As System.Windows.Forms.Button
     Friend WithEvents GbOCComp As System.Windows.Forms.GroupBox

@@ -13,7 +13,7 @@ Partial Class Main
     Friend WithEvents btnDemo As System.Windows.Forms.Button
     Friend WithEvents bgWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents z As System.Windows.Forms.Label
+    Friend WithEvents lblStatusCaption As System.Windows.Forms.Label
     Friend WithEvents lblStatus As System.Windows.Forms.Label
     Friend WithEvents tlpContainer As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
@@ -37,7 +37,7 @@ Partial Class Main
     Friend WithEvents btnMaxCurrent_Help As System.Windows.Forms.Button
     Friend WithEvents btnTestSetUp_Help As System.Windows.Forms.Button
     Friend WithEvents btnIntegration_Help As System.Windows.Forms.Button
-    Friend WithEvents lblIntergration As System.Windows.Forms.Label
+    Friend WithEvents lblIntegration As System.Windows.Forms.Label
     Friend WithEvents cmbIntegration As System.Windows.Forms.ComboBox
     Friend WithEvents btnAbort_Help As System.Windows.Forms.Button
     Friend WithEvents btnStart_Help As System.Windows.Forms.Button

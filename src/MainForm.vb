@@ -291,7 +291,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub BtnSCCompManualMode_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnSCCompManualMode.Click
-        EnterCompensation(TxtSCCompRManualMode.Text, If(RbSCRMirco.Checked, 0.000001, 0.001), txbxSCCompR,
+        EnterCompensation(TxtSCCompRManualMode.Text, If(RbSCRMicro.Checked, 0.000001, 0.001), txbxSCCompR,
                           TxtSCCompXManualMode.Text, If(RbSCXMicro.Checked, 0.000001, 0.001), txbxSCCompX)
     End Sub
 
