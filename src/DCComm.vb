@@ -170,22 +170,14 @@ Open_Tab:
     ''' in Tx_Response; no reply is read here.
     ''' </summary>
     Public Function TxRs232(ByVal sCmd As String, Optional ByVal fResponse As Boolean = True, Optional ByVal sText As String = "") As Boolean
-        Dim Rx_arr(300) As Byte
         Dim Num1 As Long
         Dim tm As Long = GetTickCount()
         Dim X As Long
         Dim Idx As Integer
-        Dim Ind As Long
         Dim Y As Long
-        Dim Rx_count As Integer
-        Dim new_string As String
         Dim delay_ctr As Long
         Dim Tm1 As UInt32
-        Dim LFcount As Integer
-        Dim fLf As Boolean
-        Dim Comma_Ctr As Integer
 
-        'GBIP FIX 6
         For delay_ctr = 1 To 1000000
             ' This busy loop runs five million iterations before every send, so its length depends
             ' on CPU speed.
@@ -253,16 +245,12 @@ Open_Tab:
         'Too many GPIB queries send garbage (various system responses) to the display and causes it to stutter and pause when changing settings in Display Mode
         'Method updated to find the instrument as either a COM port or USB device and filter out all others.
 
-        Dim inst As String
         Dim SerialPortString As String = ""
-        Dim COMMNum As String
-        Dim UseSerial As Boolean = False
         ' Reset on every call so that an earlier serial match does not carry over.
         UseSerialSession = False
         Dim DevicePresent As Boolean
 
         Dim names As List(Of String) = New List(Of String)
-        Dim filteredNames As List(Of String) = New List(Of String)
 
         names = ListOfCOMPorts()
 
@@ -323,7 +311,6 @@ Open_Tab:
 
             MessageBox.Show(My.Resources.NoResources)
         End Try
-        load_resources = load_resources
 
     End Function
 

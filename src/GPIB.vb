@@ -39,7 +39,7 @@ Module GPIB
 
     Public Sub OpenGPIB(ByVal IDNum As String, ByVal pAddr As String)
         Cursor.Current = Cursors.WaitCursor
-        Dim SecAddr As String = CStr(0)
+        Dim SecAddr As String = "0"
         Try
             GpibDevice = New Device(CInt(IDNum), CByte(pAddr), CByte(SecAddr))
             ' Sets a default Timeout Value of 10 seconds

@@ -1,15 +1,10 @@
 Imports NationalInstruments.VisaNS
-Imports DC1000_Control.Local_Resources
 Imports System.ComponentModel
 Imports System.Numerics
 
 
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
-
-#Region " Windows Form Designer generated code "
-
-#End Region
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         cmboboxPortSelect.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
